@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On 
-<System.ComponentModel.DesignerGenerated()> _
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SimpleControl
     Inherits System.Windows.Forms.UserControl
 

@@ -1,4 +1,5 @@
 Public Class SimpleControl
+    Implements TrialControl.AxMyControl
     Dim strUsername As String
 
     ''' <summary>
@@ -8,7 +9,7 @@ Public Class SimpleControl
         InitializeComponent()
     End Sub
 
-    Public Property Username() As String
+    Public Property Username() As String Implements TrialControl.AxMyControl.Username
         Get
             Return strUsername
         End Get
